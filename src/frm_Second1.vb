@@ -44,11 +44,11 @@ Public Class frm_Second1
             ' Falls back to TMKBILD1.PNG; if neither file exists, BildX stays Nothing and the
             ' background image is cleared. FromFile keeps the file locked while the image is in
             ' use.
-            If File.Exists(myPath & "\Poslogos\" & TLP1_Bild) = True Then
-                BildX = System.Drawing.Image.FromFile(myPath & "\Poslogos\" & TLP1_Bild)
+            If File.Exists(Path.Combine(myPath, "Poslogos", TLP1_Bild)) = True Then
+                BildX = System.Drawing.Image.FromFile(Path.Combine(myPath, "Poslogos", TLP1_Bild))
             Else
-                If File.Exists(myPath & "\Poslogos\" & "TMKBILD1.PNG") = True Then
-                    BildX = System.Drawing.Image.FromFile(myPath & "\Poslogos\" & "TMKBILD1.PNG")
+                If File.Exists(Path.Combine(myPath, "Poslogos", "TMKBILD1.PNG")) = True Then
+                    BildX = System.Drawing.Image.FromFile(Path.Combine(myPath, "Poslogos", "TMKBILD1.PNG"))
                 End If
             End If
             Me.BackgroundImage = BildX
@@ -60,11 +60,11 @@ Public Class frm_Second1
         If Pause = False Then
             'bild2 nach table2(linkes feld) übertragen
             Try
-                If File.Exists(myPath & "\Poslogos\" & TLP2_Bild) = True Then
-                    BildY = System.Drawing.Image.FromFile(myPath & "\Poslogos\" & TLP2_Bild)
+                If File.Exists(Path.Combine(myPath, "Poslogos", TLP2_Bild)) = True Then
+                    BildY = System.Drawing.Image.FromFile(Path.Combine(myPath, "Poslogos", TLP2_Bild))
                 Else
-                    If File.Exists(myPath & "\Poslogos\" & "TMKBILD2.PNG") = True Then
-                        BildY = System.Drawing.Image.FromFile(myPath & "\Poslogos\" & "TMKBILD2.PNG")
+                    If File.Exists(Path.Combine(myPath, "Poslogos", "TMKBILD2.PNG")) = True Then
+                        BildY = System.Drawing.Image.FromFile(Path.Combine(myPath, "Poslogos", "TMKBILD2.PNG"))
 
                     End If
 
