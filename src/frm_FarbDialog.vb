@@ -3,6 +3,8 @@ Public Class frm_FarbDialog
     Public instance As ColorTranslator
     Private Sub frm_FarbDialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim strArray As String() = [Enum].GetNames(GetType(KnownColor))
+        ' Load runs at every ShowDialog of the same instance, so the list is filled anew.
+        cb_Farben.Items.Clear()
         For Each strColor In strArray
             Dim col As KnownColor = DirectCast([Enum].Parse(GetType(KnownColor), strColor), KnownColor)
             ' Keeps only colours after Transparent in KnownColor, which drops the system colours
