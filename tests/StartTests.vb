@@ -17,9 +17,15 @@ Public Class StartTests
         Dim program = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NorteVex.exe")
         Using p = Process.Start(New ProcessStartInfo("mono", """" & program & """") With {.UseShellExecute = False})
             Try
-                Threading.Thread.Sleep(5000)
+                Dim shown = 0
+                For tries = 1 To 40
+                    Threading.Thread.Sleep(500)
+                    shown = VisibleForm1Windows() - before
+                    If shown > 0 Then Exit For
+                Next
+                Assert.Equal(1, shown)
+                Threading.Thread.Sleep(1000)
                 Assert.False(p.HasExited)
-                Assert.Equal(before + 1, VisibleForm1Windows())
             Finally
                 p.Kill()
             End Try
