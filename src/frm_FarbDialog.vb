@@ -16,8 +16,10 @@ Public Class frm_FarbDialog
         Next
 
 
-        ' A colour code the caller puts here before showing the form sets the first preview; an
-        ' unreadable code falls back to Control.
+        ' A colour code the caller puts here before showing the form is the list's text, so OK
+        ' without editing keeps it, and sets the first preview; an unreadable code falls back to
+        ' Control.
+        cb_Farben.Text = colResult
         If colResult <> "" Then
             Try
                 pan_Color.BackColor = ColorTranslator.FromHtml(colResult)
