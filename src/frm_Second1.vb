@@ -31,7 +31,6 @@ Public Class frm_Second1
         Dim BildX As Image
         Dim BildY As Image
 
-        Dim frmcol As System.Drawing.ColorTranslator
         'Color nach Farbe verändern
         Try
             ' An unparsable colour string falls back to SteelBlue.
